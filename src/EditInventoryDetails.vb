@@ -1,0 +1,23 @@
+Public Class EditInventoryDetails
+
+    Friend Sub LoadOrders(ByVal InventoryID As String)
+        ' ClearBeforeFill empties the table first, so the controls bind only to matching rows.
+        Me.InventoryTableAdapter.FillByInventoryID(BBSDataSet.Inventory, InventoryID)
+
+    End Sub
+
+    Private Sub EditInventoryDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Validate()
+        ' Commits the last pending edit so Update writes it.
+        Me.InventoryBindingSource.EndEdit()
+        Me.InventoryTableAdapter.Update(Me.BBSDataSet.Inventory)
+        MsgBox("Saved", MsgBoxStyle.OkOnly, "Changes Saved")
+        Me.Close()
+
+    End Sub
+End Class
