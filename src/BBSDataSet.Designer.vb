@@ -1213,3 +1213,138 @@ Public Class BBSDataSet
         End Property
     End Class
 End Class
+
+Namespace BBSDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Partial Public Class InventoryTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.MySqlConnector.MySqlDataAdapter
+        
+        Private _connection As Global.MySqlConnector.MySqlConnection
+        
+        Private _commandCollection() As Global.MySqlConnector.MySqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.MySqlConnector.MySqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend ReadOnly Property Connection() As Global.MySqlConnector.MySqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me._connection = New Global.MySqlConnector.MySqlConnection(Global.TalbeTec.My.MySettings.Default.BBSConnectionString)
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.MySqlConnector.MySqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.MySqlConnector.MySqlDataAdapter()
+            Me._adapter.DeleteCommand = New Global.MySqlConnector.MySqlCommand("DELETE FROM Inventory WHERE (InventoryID = @Original_InventoryID)", Me.Connection)
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Original_InventoryID", Global.MySqlConnector.MySqlDbType.Int32, 0, "InventoryID")).SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.InsertCommand = New Global.MySqlConnector.MySqlCommand("INSERT INTO Inventory (ItemNo, ItemName, ItemDescription, InStock, Cost) VALUES (@ItemNo, @ItemName, @ItemDescription, @InStock, @Cost);"& _ 
+                " SELECT InventoryID, ItemNo, ItemName, ItemDescription, InStock, Cost FROM Inventory WHERE (InventoryID = LAST_INSERT_ID())", Me.Connection)
+            Me.AddValueParameters(Me._adapter.InsertCommand)
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
+            Me._adapter.UpdateCommand = New Global.MySqlConnector.MySqlCommand("UPDATE Inventory SET ItemNo = @ItemNo, ItemName = @ItemName, ItemDescription = @ItemDescription, InStock = @InStock, Cost = @Cost"& _ 
+                " WHERE (InventoryID = @Original_InventoryID)", Me.Connection)
+            Me.AddValueParameters(Me._adapter.UpdateCommand)
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Original_InventoryID", Global.MySqlConnector.MySqlDbType.Int32, 0, "InventoryID")).SourceVersion = Global.System.Data.DataRowVersion.Original
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub AddValueParameters(ByVal command As Global.MySqlConnector.MySqlCommand)
+            command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@ItemNo", Global.MySqlConnector.MySqlDbType.VarChar, 50, "ItemNo"))
+            command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@ItemName", Global.MySqlConnector.MySqlDbType.VarChar, 50, "ItemName"))
+            command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@ItemDescription", Global.MySqlConnector.MySqlDbType.VarChar, 50, "ItemDescription"))
+            command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@InStock", Global.MySqlConnector.MySqlDbType.VarChar, 50, "InStock"))
+            command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Cost", Global.MySqlConnector.MySqlDbType.Decimal, 0, "Cost"))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.MySqlConnector.MySqlCommand(1) {}
+            Me._commandCollection(0) = New Global.MySqlConnector.MySqlCommand("SELECT InventoryID, ItemNo, ItemName, ItemDescription, InStock, Cost FROM Inventory", Me.Connection)
+            Me._commandCollection(1) = New Global.MySqlConnector.MySqlCommand("SELECT InventoryID, ItemNo, ItemName, ItemDescription, InStock, Cost FROM Inventory WHERE (InventoryID = @InventoryID)", Me.Connection)
+            Me._commandCollection(1).Parameters.Add(New Global.MySqlConnector.MySqlParameter("@InventoryID", Global.MySqlConnector.MySqlDbType.Int32, 0, "InventoryID"))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As BBSDataSet.InventoryDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillByInventoryID(ByVal dataTable As BBSDataSet.InventoryDataTable, ByVal InventoryID As Integer) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(InventoryID,Integer)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As BBSDataSet.InventoryDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,10 @@
+CREATE DATABASE IF NOT EXISTS BBS;
+USE BBS;
+CREATE TABLE IF NOT EXISTS Inventory (
+    InventoryID INT AUTO_INCREMENT PRIMARY KEY,
+    ItemNo VARCHAR(50),
+    ItemName VARCHAR(50),
+    ItemDescription VARCHAR(50),
+    InStock VARCHAR(50),
+    Cost DECIMAL(10, 2)
+);
