@@ -32,7 +32,7 @@ Friend Module Forms
 
     Friend Sub CloseAll()
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Close()
+            form.Dispose()
         Next
     End Sub
 End Module
