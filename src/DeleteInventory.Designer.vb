@@ -54,6 +54,7 @@ Partial Class DeleteInventory
         '
         'InventoryDataGridView
         '
+        Me.InventoryDataGridView.AllowUserToAddRows = False
         Me.InventoryDataGridView.AutoGenerateColumns = False
         Me.InventoryDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})
         Me.InventoryDataGridView.DataSource = Me.InventoryBindingSource

@@ -1,0 +1,60 @@
+Public Class EditAndDeleteTests
+    Implements IDisposable
+
+    Private ReadOnly otherName As String = UniqueName("other")
+    Private ReadOnly other As Integer = AddItem(otherName)
+    Private ReadOnly picked As Integer = AddItem(UniqueName("picked"))
+
+    <Fact>
+    Public Sub EditOpensTheClickedItemAndSavesTheChange()
+        Dim list As New TalbeTec.EditInventory()
+        list.Show()
+
+        ClickRow(list.InventoryDataGridView, picked)
+
+        Dim details As TalbeTec.EditInventoryDetails = OpenForm(Of TalbeTec.EditInventoryDetails)()
+        Assert.True(list.IsDisposed)
+        Assert.Equal(1, details.InventoryBindingSource.Count)
+        Assert.Equal(CStr(picked), details.InventoryIDTextBox.Text)
+        Dim changed As String = UniqueName("edited")
+        details.ItemNameTextBox.Text = changed
+        details.ItemNameTextBox.DataBindings(0).WriteValue()
+
+        Assert.True(ClickClosingMessage(AddressOf details.Button1.PerformClick, "Changes Saved"))
+
+        Assert.True(details.IsDisposed)
+        Assert.Equal(changed, ItemName(picked))
+        Assert.Equal(otherName, ItemName(other))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteOpensTheClickedItemAndRemovesOnlyIt()
+        Dim list As New TalbeTec.DeleteInventory()
+        list.Show()
+
+        ClickRow(list.InventoryDataGridView, picked)
+
+        Dim details As TalbeTec.DeleteInventoryDetails = OpenForm(Of TalbeTec.DeleteInventoryDetails)()
+        Assert.True(list.IsDisposed)
+        Assert.Equal(1, details.InventoryBindingSource.Count)
+        Assert.Equal(CStr(picked), details.InventoryIDTextBox.Text)
+
+        Assert.True(ClickClosingMessage(AddressOf details.Button1.PerformClick, "Deleted"))
+
+        Assert.True(details.IsDisposed)
+        Assert.Null(ItemName(picked))
+        Assert.Equal(otherName, ItemName(other))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteDetailsOpenedOnItsOwnShowsEveryItem()
+        Dim details As New TalbeTec.DeleteInventoryDetails()
+        details.Show()
+
+        Assert.Equal(CInt(CLng(Scalar("SELECT COUNT(*) FROM Inventory"))), details.InventoryBindingSource.Count)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class
