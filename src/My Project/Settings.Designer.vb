@@ -16,7 +16,6 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Server=localhost;Database=BBS;User ID=talbetec;Password=talbetec")>  _
         Public ReadOnly Property BBSConnectionString() As String
             Get
