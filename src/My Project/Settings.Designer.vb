@@ -23,16 +23,4 @@ Namespace My
             End Get
         End Property
     End Class
-    
-    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
-     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
-    Friend Module MySettingsProperty
-        
-        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
-        Friend ReadOnly Property Settings() As Global.TalbeTec.My.MySettings
-            Get
-                Return Global.TalbeTec.My.MySettings.Default
-            End Get
-        End Property
-    End Module
 End Namespace
