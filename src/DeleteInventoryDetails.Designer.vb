@@ -160,6 +160,8 @@ Partial Class DeleteInventoryDetails
         'CostComboBox
         '
         Me.CostComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "Cost", True))
+        ' An empty Cost box stores no cost (Mono would parse "" as a Decimal, fail, and hold the cursor in the box).
+        AddHandler Me.CostComboBox.DataBindings("Text").Parse, Sub(sender, e) If CStr(e.Value) = "" Then e.Value = DBNull.Value
         Me.CostComboBox.FormattingEnabled = True
         Me.CostComboBox.Location = New System.Drawing.Point(121, 164)
         Me.CostComboBox.Name = "CostComboBox"

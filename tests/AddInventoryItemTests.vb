@@ -11,11 +11,11 @@ Public Class AddInventoryItemTests
 
     Private Sub Type(ByVal itemName As String, ByVal cost As String)
         form.BindingNavigatorAddNewItem.PerformClick()
-        form.ItemNoTextBox.Text = "A-1"
-        form.ItemNameTextBox.Text = itemName
-        form.ItemDescriptionTextBox.Text = "added"
-        form.InStockTextBox.Text = "9"
-        form.CostComboBox.Text = cost
+        TypeInto(form.ItemNoTextBox, "A-1")
+        TypeInto(form.ItemNameTextBox, itemName)
+        TypeInto(form.ItemDescriptionTextBox, "added")
+        TypeInto(form.InStockTextBox, "9")
+        TypeInto(form.CostComboBox, cost)
     End Sub
 
     <Fact>
@@ -38,6 +38,18 @@ Public Class AddInventoryItemTests
         Assert.True(ClickClosingMessage(AddressOf form.InventoryBindingNavigatorSaveItem.PerformClick, "Saved"))
 
         Assert.Equal(DBNull.Value, Scalar("SELECT Cost FROM Inventory WHERE ItemName = @p0", name))
+    End Sub
+
+    <Fact>
+    Public Sub SecondItemIsStoredAfterTheCursorWasLeftInTheNewRowsEmptyCost()
+        Type(UniqueName("first"), "3.50")
+        Assert.True(ClickClosingMessage(AddressOf form.InventoryBindingNavigatorSaveItem.PerformClick, "Saved"))
+        Dim name As String = UniqueName("second")
+        Type(name, "0.75")
+
+        Assert.True(ClickClosingMessage(AddressOf form.InventoryBindingNavigatorSaveItem.PerformClick, "Saved"))
+
+        Assert.Equal("A-1|added|9|0.75", Scalar("SELECT CONCAT_WS('|', ItemNo, ItemDescription, InStock, Cost) FROM Inventory WHERE ItemName = @p0", name))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -28,6 +28,23 @@ Public Class EditAndDeleteTests
     End Sub
 
     <Fact>
+    Public Sub EditOfAnItemWithNoCostIsSavedWithCostLeftEmptyButNotWithCostNotANumber()
+        Scalar("UPDATE Inventory SET Cost = NULL WHERE InventoryID = @p0", picked)
+        Dim list As New TalbeTec.EditInventory()
+        list.Show()
+        ClickRow(list.InventoryDataGridView, picked)
+        Dim details As TalbeTec.EditInventoryDetails = OpenForm(Of TalbeTec.EditInventoryDetails)()
+
+        TypeInto(details.InStockTextBox, "7")
+        TypeInto(details.CostComboBox, "abc")
+        Assert.False(ClickClosingMessage(Sub() ClickButton(details.Button1), "Changes Saved"))
+        TypeInto(details.CostComboBox, "")
+
+        Assert.True(ClickClosingMessage(Sub() ClickButton(details.Button1), "Changes Saved"))
+        Assert.Equal("7|", Scalar("SELECT CONCAT(InStock, '|', IFNULL(Cost, '')) FROM Inventory WHERE InventoryID = @p0", picked))
+    End Sub
+
+    <Fact>
     Public Sub DeleteOpensTheClickedItemAndRemovesOnlyIt()
         Dim list As New TalbeTec.DeleteInventory()
         list.Show()

@@ -26,6 +26,18 @@ Friend Module Forms
             .Invoke(grid, New Object() {New DataGridViewCellEventArgs(2, row.Index)})
     End Sub
 
+    ' Clicks into a box and types as a user would: the text goes where the cursor is, and the cursor
+    ' stays in the box it should leave when that box refuses its text.
+    Friend Sub TypeInto(ByVal box As Control, ByVal text As String)
+        box.Focus()
+        box.FindForm().ActiveControl.Text = text
+    End Sub
+
+    ' Clicks a button as a user would: it is clicked only when the cursor can move onto it.
+    Friend Sub ClickButton(ByVal button As Button)
+        If button.Focus() Then button.PerformClick()
+    End Sub
+
     Friend Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().Single()
     End Function
