@@ -5,14 +5,18 @@ Public Class EditAndDeleteTests
     Private ReadOnly other As Integer = AddItem(otherName)
     Private ReadOnly picked As Integer = AddItem(UniqueName("picked"))
 
+    ' Shows a list screen, clicks the picked item's row and returns the details screen that opens.
+    Private Function OpenPicked(Of T As Form)(ByVal grid As DataGridView) As T
+        grid.FindForm().Show()
+        ClickRow(grid, picked)
+        Return OpenForm(Of T)()
+    End Function
+
     <Fact>
     Public Sub EditOpensTheClickedItemAndSavesTheChange()
         Dim list As New TalbeTec.EditInventory()
-        list.Show()
 
-        ClickRow(list.InventoryDataGridView, picked)
-
-        Dim details As TalbeTec.EditInventoryDetails = OpenForm(Of TalbeTec.EditInventoryDetails)()
+        Dim details As TalbeTec.EditInventoryDetails = OpenPicked(Of TalbeTec.EditInventoryDetails)(list.InventoryDataGridView)
         Assert.True(list.IsDisposed)
         Assert.Equal(1, details.InventoryBindingSource.Count)
         Assert.Equal(CStr(picked), details.InventoryIDTextBox.Text)
@@ -30,10 +34,7 @@ Public Class EditAndDeleteTests
     <Fact>
     Public Sub EditOfAnItemWithNoCostIsSavedWithCostLeftEmptyButNotWithCostNotANumber()
         Scalar("UPDATE Inventory SET Cost = NULL WHERE InventoryID = @p0", picked)
-        Dim list As New TalbeTec.EditInventory()
-        list.Show()
-        ClickRow(list.InventoryDataGridView, picked)
-        Dim details As TalbeTec.EditInventoryDetails = OpenForm(Of TalbeTec.EditInventoryDetails)()
+        Dim details As TalbeTec.EditInventoryDetails = OpenPicked(Of TalbeTec.EditInventoryDetails)(New TalbeTec.EditInventory().InventoryDataGridView)
 
         TypeInto(details.InStockTextBox, "7")
         TypeInto(details.CostComboBox, "abc")
@@ -47,11 +48,8 @@ Public Class EditAndDeleteTests
     <Fact>
     Public Sub DeleteOpensTheClickedItemAndRemovesOnlyIt()
         Dim list As New TalbeTec.DeleteInventory()
-        list.Show()
 
-        ClickRow(list.InventoryDataGridView, picked)
-
-        Dim details As TalbeTec.DeleteInventoryDetails = OpenForm(Of TalbeTec.DeleteInventoryDetails)()
+        Dim details As TalbeTec.DeleteInventoryDetails = OpenPicked(Of TalbeTec.DeleteInventoryDetails)(list.InventoryDataGridView)
         Assert.True(list.IsDisposed)
         Assert.Equal(1, details.InventoryBindingSource.Count)
         Assert.Equal(CStr(picked), details.InventoryIDTextBox.Text)
