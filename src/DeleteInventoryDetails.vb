@@ -38,7 +38,10 @@ Public Class DeleteInventoryDetails
             Me.InventoryTableAdapter.Update(eRow)
             Me.BBSDataSet.AcceptChanges()
         Catch ex As Exception
-
+            ' The database refused the delete: the row comes back, so the item stays shown and can be tried again.
+            eRow.RejectChanges()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Not Deleted")
+            Return
         End Try
 
         MsgBox("Deleted", , "Deleted")

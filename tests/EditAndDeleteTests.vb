@@ -62,6 +62,21 @@ Public Class EditAndDeleteTests
     End Sub
 
     <Fact>
+    Public Sub DeleteThatTheDatabaseRefusesIsNotReportedAsDoneAndCanBeTriedAgain()
+        Scalar("CREATE TABLE IF NOT EXISTS OrderLines (InventoryID INT, FOREIGN KEY (InventoryID) REFERENCES Inventory (InventoryID))")
+        Scalar("INSERT INTO OrderLines VALUES (@p0)", picked)
+        Dim details As TalbeTec.DeleteInventoryDetails = OpenPicked(Of TalbeTec.DeleteInventoryDetails)(New TalbeTec.DeleteInventory().InventoryDataGridView)
+
+        Assert.True(ClickClosingMessage(AddressOf details.Button1.PerformClick, "Not Deleted"))
+        Assert.False(details.IsDisposed)
+        Assert.NotNull(ItemName(picked))
+
+        Scalar("DROP TABLE OrderLines")
+        Assert.True(ClickClosingMessage(AddressOf details.Button1.PerformClick, "Deleted"))
+        Assert.Null(ItemName(picked))
+    End Sub
+
+    <Fact>
     Public Sub DeleteDetailsOpenedOnItsOwnShowsEveryItem()
         Dim details As New TalbeTec.DeleteInventoryDetails()
         details.Show()

@@ -1,13 +1,13 @@
 ' Drives the program's forms as a user would: message boxes are closed, grid rows clicked.
 Friend Module Forms
 
-    ' Runs a click whose handler shows a message box, closes that box, and tells whether it came up.
+    ' Runs a click whose handler shows a message box, closes every box, and tells whether one with the caption came up.
     Friend Function ClickClosingMessage(ByVal click As Action, ByVal caption As String) As Boolean
         Dim seen As Boolean = False
         Dim closer As New Timer With {.Interval = 100}
         AddHandler closer.Tick, Sub()
-                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Text = caption).ToList()
-                                        seen = True
+                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                        seen = seen OrElse box.Text = caption
                                         box.Close()
                                     Next
                                 End Sub
