@@ -23,9 +23,9 @@ Public Class DeleteInventory
 
         sDetails = New DeleteInventoryDetails()
 
-        sDetails.LoadOrders(CStr(sInventory.InventoryID))
+        sDetails.LoadInventoryItem(CStr(sInventory.InventoryID))
 
-        ' LoadOrders must run before Show, because Show raises Load, which fills the whole table
+        ' LoadInventoryItem must run before Show, because Show raises Load, which fills the whole table
         ' unless loadedByID is already set.
         sDetails.Show()
         Me.Close()

@@ -1,11 +1,11 @@
 Public Class DeleteInventoryDetails
 
     ''' <summary>
-    ''' Set by LoadOrders so that Load keeps the single-item fill instead of refilling every row.
+    ''' Set by LoadInventoryItem so that Load keeps the single-item fill instead of refilling every row.
     ''' </summary>
     Private loadedByID As Boolean
 
-    Friend Sub LoadOrders(ByVal InventoryID As String)
+    Friend Sub LoadInventoryItem(ByVal InventoryID As String)
         Me.InventoryTableAdapter.FillByInventoryID(Me.BBSDataSet.Inventory, CInt(InventoryID))
         loadedByID = True
 

@@ -22,7 +22,7 @@ Public Class EditInventory
 
         ' The details form has its own dataset, so edits there don't show in this grid.
         Dim emp As New EditInventoryDetails
-        emp.LoadOrders(invRow.InventoryID)
+        emp.LoadInventoryItem(invRow.InventoryID)
         emp.Show()
         Me.Close()
 
