@@ -23,7 +23,7 @@ Public Class DeleteInventory
 
         sDetails = New DeleteInventoryDetails()
 
-        sDetails.LoadInventoryItem(CStr(sInventory.InventoryID))
+        sDetails.LoadInventoryItem(sInventory.InventoryID)
 
         ' LoadInventoryItem must run before Show, because Show raises Load, which fills the whole table
         ' unless loadedByID is already set.

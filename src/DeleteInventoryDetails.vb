@@ -5,8 +5,8 @@ Public Class DeleteInventoryDetails
     ''' </summary>
     Private loadedByID As Boolean
 
-    Friend Sub LoadInventoryItem(ByVal InventoryID As String)
-        Me.InventoryTableAdapter.FillByInventoryID(Me.BBSDataSet.Inventory, CInt(InventoryID))
+    Friend Sub LoadInventoryItem(ByVal InventoryID As Integer)
+        Me.InventoryTableAdapter.FillByInventoryID(Me.BBSDataSet.Inventory, InventoryID)
         loadedByID = True
 
     End Sub

@@ -1,6 +1,6 @@
 Public Class EditInventoryDetails
 
-    Friend Sub LoadInventoryItem(ByVal InventoryID As String)
+    Friend Sub LoadInventoryItem(ByVal InventoryID As Integer)
         ' ClearBeforeFill empties the table first, so the controls bind only to matching rows.
         Me.InventoryTableAdapter.FillByInventoryID(BBSDataSet.Inventory, InventoryID)
 
