@@ -1,5 +1,3 @@
-Imports System.Windows.Forms.DataGridViewCellEventArgs
-
 Public Class EditInventory
 
     Private Sub InventoryBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -21,9 +19,9 @@ Public Class EditInventory
         Dim invRow As BBSDataSet.InventoryRow = CType(rowView.Row, BBSDataSet.InventoryRow)
 
         ' The details form has its own dataset, so edits there don't show in this grid.
-        Dim emp As New EditInventoryDetails
-        emp.LoadInventoryItem(invRow.InventoryID)
-        emp.Show()
+        Dim details As New EditInventoryDetails
+        details.LoadInventoryItem(invRow.InventoryID)
+        details.Show()
         Me.Close()
 
     End Sub
