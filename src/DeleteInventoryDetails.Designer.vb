@@ -32,7 +32,7 @@ Partial Class DeleteInventoryDetails
         Me.ItemDescriptionTextBox = New System.Windows.Forms.TextBox()
         Me.InStockTextBox = New System.Windows.Forms.TextBox()
         Me.CostComboBox = New System.Windows.Forms.ComboBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.DeleteItemButton = New System.Windows.Forms.Button()
         Dim InventoryIDLabel As System.Windows.Forms.Label
         Dim ItemNoLabel As System.Windows.Forms.Label
         Dim ItemNameLabel As System.Windows.Forms.Label
@@ -168,21 +168,21 @@ Partial Class DeleteInventoryDetails
         Me.CostComboBox.Size = New System.Drawing.Size(121, 21)
         Me.CostComboBox.TabIndex = 12
         '
-        'Button1
+        'DeleteItemButton
         '
-        Me.Button1.Location = New System.Drawing.Point(121, 204)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(121, 23)
-        Me.Button1.TabIndex = 13
-        Me.Button1.Text = "Delete Item"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.DeleteItemButton.Location = New System.Drawing.Point(121, 204)
+        Me.DeleteItemButton.Name = "DeleteItemButton"
+        Me.DeleteItemButton.Size = New System.Drawing.Size(121, 23)
+        Me.DeleteItemButton.TabIndex = 13
+        Me.DeleteItemButton.Text = "Delete Item"
+        Me.DeleteItemButton.UseVisualStyleBackColor = True
         '
         'DeleteInventoryDetails
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(292, 266)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.DeleteItemButton)
         Me.Controls.Add(InventoryIDLabel)
         Me.Controls.Add(Me.InventoryIDTextBox)
         Me.Controls.Add(ItemNoLabel)
@@ -213,5 +213,5 @@ Partial Class DeleteInventoryDetails
     Friend WithEvents ItemDescriptionTextBox As System.Windows.Forms.TextBox
     Friend WithEvents InStockTextBox As System.Windows.Forms.TextBox
     Friend WithEvents CostComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents DeleteItemButton As System.Windows.Forms.Button
 End Class

@@ -25,7 +25,7 @@ Public Class DeleteInventoryDetails
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub DeleteItemButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteItemButton.Click
         Dim eRow As DataRow
 
         eRow = CType(Me.InventoryBindingSource.Current, DataRowView).Row

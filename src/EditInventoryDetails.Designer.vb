@@ -32,7 +32,7 @@ Partial Class EditInventoryDetails
         Me.ItemDescriptionTextBox = New System.Windows.Forms.TextBox
         Me.InStockTextBox = New System.Windows.Forms.TextBox
         Me.CostComboBox = New System.Windows.Forms.ComboBox
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.SaveChangesButton = New System.Windows.Forms.Button
         Dim InventoryIDLabel As System.Windows.Forms.Label = New System.Windows.Forms.Label
         Dim ItemNoLabel As System.Windows.Forms.Label = New System.Windows.Forms.Label
         Dim ItemNameLabel As System.Windows.Forms.Label
@@ -166,21 +166,21 @@ Partial Class EditInventoryDetails
         Me.CostComboBox.Size = New System.Drawing.Size(121, 21)
         Me.CostComboBox.TabIndex = 12
         '
-        'Button1
+        'SaveChangesButton
         '
-        Me.Button1.Location = New System.Drawing.Point(130, 191)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(121, 23)
-        Me.Button1.TabIndex = 13
-        Me.Button1.Text = "Save Changes" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.SaveChangesButton.Location = New System.Drawing.Point(130, 191)
+        Me.SaveChangesButton.Name = "SaveChangesButton"
+        Me.SaveChangesButton.Size = New System.Drawing.Size(121, 23)
+        Me.SaveChangesButton.TabIndex = 13
+        Me.SaveChangesButton.Text = "Save Changes" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.SaveChangesButton.UseVisualStyleBackColor = True
         '
         'EditInventoryDetails
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(310, 266)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.SaveChangesButton)
         Me.Controls.Add(InventoryIDLabel)
         Me.Controls.Add(Me.InventoryIDTextBox)
         Me.Controls.Add(ItemNoLabel)
@@ -211,5 +211,5 @@ Partial Class EditInventoryDetails
     Friend WithEvents ItemDescriptionTextBox As System.Windows.Forms.TextBox
     Friend WithEvents InStockTextBox As System.Windows.Forms.TextBox
     Friend WithEvents CostComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents SaveChangesButton As System.Windows.Forms.Button
 End Class

@@ -11,7 +11,7 @@ Public Class EditInventoryDetails
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub SaveChangesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveChangesButton.Click
         Me.Validate()
         ' Commits the last pending edit so Update writes it.
         Me.InventoryBindingSource.EndEdit()

@@ -24,7 +24,7 @@ Public Class EditAndDeleteTests
         details.ItemNameTextBox.Text = changed
         details.ItemNameTextBox.DataBindings(0).WriteValue()
 
-        Assert.True(ClickClosingMessage(AddressOf details.Button1.PerformClick, "Changes Saved"))
+        Assert.True(ClickClosingMessage(AddressOf details.SaveChangesButton.PerformClick, "Changes Saved"))
 
         Assert.True(details.IsDisposed)
         Assert.Equal(changed, ItemName(picked))
@@ -38,10 +38,10 @@ Public Class EditAndDeleteTests
 
         TypeInto(details.InStockTextBox, "7")
         TypeInto(details.CostComboBox, "abc")
-        Assert.False(ClickClosingMessage(Sub() ClickButton(details.Button1), "Changes Saved"))
+        Assert.False(ClickClosingMessage(Sub() ClickButton(details.SaveChangesButton), "Changes Saved"))
         TypeInto(details.CostComboBox, "")
 
-        Assert.True(ClickClosingMessage(Sub() ClickButton(details.Button1), "Changes Saved"))
+        Assert.True(ClickClosingMessage(Sub() ClickButton(details.SaveChangesButton), "Changes Saved"))
         Assert.Equal("7|", Scalar("SELECT CONCAT(InStock, '|', IFNULL(Cost, '')) FROM Inventory WHERE InventoryID = @p0", picked))
     End Sub
 
@@ -54,7 +54,7 @@ Public Class EditAndDeleteTests
         Assert.Equal(1, details.InventoryBindingSource.Count)
         Assert.Equal(CStr(picked), details.InventoryIDTextBox.Text)
 
-        Assert.True(ClickClosingMessage(AddressOf details.Button1.PerformClick, "Deleted"))
+        Assert.True(ClickClosingMessage(AddressOf details.DeleteItemButton.PerformClick, "Deleted"))
 
         Assert.True(details.IsDisposed)
         Assert.Null(ItemName(picked))
@@ -67,12 +67,12 @@ Public Class EditAndDeleteTests
         Scalar("INSERT INTO OrderLines VALUES (@p0)", picked)
         Dim details As TalbeTec.DeleteInventoryDetails = OpenPicked(Of TalbeTec.DeleteInventoryDetails)(New TalbeTec.DeleteInventory().InventoryDataGridView)
 
-        Assert.True(ClickClosingMessage(AddressOf details.Button1.PerformClick, "Not Deleted"))
+        Assert.True(ClickClosingMessage(AddressOf details.DeleteItemButton.PerformClick, "Not Deleted"))
         Assert.False(details.IsDisposed)
         Assert.NotNull(ItemName(picked))
 
         Scalar("DROP TABLE OrderLines")
-        Assert.True(ClickClosingMessage(AddressOf details.Button1.PerformClick, "Deleted"))
+        Assert.True(ClickClosingMessage(AddressOf details.DeleteItemButton.PerformClick, "Deleted"))
         Assert.Null(ItemName(picked))
     End Sub
 
